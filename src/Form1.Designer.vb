@@ -1,0 +1,100 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.KryptonLabel1 = New ComponentFactory.Krypton.Toolkit.KryptonLabel
+        Me.KryptonLabel2 = New ComponentFactory.Krypton.Toolkit.KryptonLabel
+        Me.KryptonButton1 = New ComponentFactory.Krypton.Toolkit.KryptonButton
+        Me.KryptonButton2 = New ComponentFactory.Krypton.Toolkit.KryptonButton
+        Me.KryptonPanel1 = New ComponentFactory.Krypton.Toolkit.KryptonPanel
+        CType(Me.KryptonPanel1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.KryptonPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'KryptonLabel1
+        '
+        Me.KryptonLabel1.Location = New System.Drawing.Point(12, 12)
+        Me.KryptonLabel1.Name = "KryptonLabel1"
+        Me.KryptonLabel1.Size = New System.Drawing.Size(120, 20)
+        Me.KryptonLabel1.TabIndex = 0
+        Me.KryptonLabel1.Values.Text = "Money earned: $0"
+        '
+        'KryptonLabel2
+        '
+        Me.KryptonLabel2.Location = New System.Drawing.Point(12, 38)
+        Me.KryptonLabel2.Name = "KryptonLabel2"
+        Me.KryptonLabel2.Size = New System.Drawing.Size(120, 20)
+        Me.KryptonLabel2.TabIndex = 1
+        Me.KryptonLabel2.Values.Text = "Sales made: 0"
+        '
+        'KryptonButton1
+        '
+        Me.KryptonButton1.Location = New System.Drawing.Point(12, 70)
+        Me.KryptonButton1.Name = "KryptonButton1"
+        Me.KryptonButton1.Size = New System.Drawing.Size(160, 25)
+        Me.KryptonButton1.TabIndex = 2
+        Me.KryptonButton1.Values.Text = "Add/Remove from Sales"
+        '
+        'KryptonButton2
+        '
+        Me.KryptonButton2.Location = New System.Drawing.Point(178, 70)
+        Me.KryptonButton2.Name = "KryptonButton2"
+        Me.KryptonButton2.Size = New System.Drawing.Size(90, 25)
+        Me.KryptonButton2.TabIndex = 3
+        Me.KryptonButton2.Values.Text = "Calculator"
+        '
+        'KryptonPanel1
+        '
+        Me.KryptonPanel1.Controls.Add(Me.KryptonLabel1)
+        Me.KryptonPanel1.Controls.Add(Me.KryptonLabel2)
+        Me.KryptonPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.KryptonPanel1.Location = New System.Drawing.Point(0, 0)
+        Me.KryptonPanel1.Name = "KryptonPanel1"
+        Me.KryptonPanel1.Size = New System.Drawing.Size(280, 107)
+        Me.KryptonPanel1.TabIndex = 4
+        '
+        'Form1
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(280, 107)
+        Me.Controls.Add(Me.KryptonButton2)
+        Me.Controls.Add(Me.KryptonButton1)
+        Me.Controls.Add(Me.KryptonPanel1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.Name = "Form1"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "SimplePOS"
+        CType(Me.KryptonPanel1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.KryptonPanel1.ResumeLayout(False)
+        Me.KryptonPanel1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents KryptonLabel1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonButton1 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton2 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonPanel1 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+End Class
