@@ -112,8 +112,10 @@ Public Class CalculatorTests
     Public Sub OperatorsApplyLeftToRightAndDivisionByZeroChangesNothing()
         OnOwnThread(
             Sub()
+                SetUp("Corner Shop", "alice", "pw1", "bob", "pw2")
+                LogIn("alice", "pw1")
+                Forms.Form1.KryptonButton2.PerformClick()
                 Dim calc = Forms.calcu
-                calc.Show()
                 For Each stepTaken In {(2, calc.KryptonButton5), (3, calc.KryptonButton1), (4, calc.KryptonButton4), (5, calc.KryptonButton2), (0, calc.KryptonButton3), (3, calc.KryptonButton3)}
                     calc.KryptonNumericUpDown1.Value = stepTaken.Item1
                     stepTaken.Item2.PerformClick()
